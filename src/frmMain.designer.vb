@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmMain
     Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -1443,4 +1459,145 @@ Partial Class frmMain
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents mns As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmNew As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmOpen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmSave As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmSaveAs As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsmExit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmAbout As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pnlSettings As System.Windows.Forms.Panel
+    Friend WithEvents rad0 As System.Windows.Forms.RadioButton
+    Friend WithEvents rad3 As System.Windows.Forms.RadioButton
+    Friend WithEvents rad2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rad1 As System.Windows.Forms.RadioButton
+    Friend WithEvents pnl1 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents txtFinTitle As System.Windows.Forms.TextBox
+    Friend WithEvents txtFinBody As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtInstallSub As System.Windows.Forms.TextBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents txtInstall As System.Windows.Forms.TextBox
+    Friend WithEvents grpStart As System.Windows.Forms.GroupBox
+    Friend WithEvents txtStartSub As System.Windows.Forms.TextBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents txtStartTitle As System.Windows.Forms.TextBox
+    Friend WithEvents txtStartBody As System.Windows.Forms.TextBox
+    Friend WithEvents grpAdd As System.Windows.Forms.GroupBox
+    Friend WithEvents txtAddSub As System.Windows.Forms.TextBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents txtAddTitle As System.Windows.Forms.TextBox
+    Friend WithEvents txtAddBody As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnApp As System.Windows.Forms.Button
+    Friend WithEvents txtApp As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents txtAppSub As System.Windows.Forms.TextBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents txtAppTitle As System.Windows.Forms.TextBox
+    Friend WithEvents txtAppBody As System.Windows.Forms.TextBox
+    Friend WithEvents grpLicence As System.Windows.Forms.GroupBox
+    Friend WithEvents txtLicenceSub As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents txtLicenceTitle As System.Windows.Forms.TextBox
+    Friend WithEvents txtLicenceBody As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnSide As System.Windows.Forms.Button
+    Friend WithEvents txtSide As System.Windows.Forms.TextBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents txtWelcomeTitle As System.Windows.Forms.TextBox
+    Friend WithEvents txtWelcomeBody As System.Windows.Forms.TextBox
+    Friend WithEvents pnl2 As System.Windows.Forms.Panel
+    Friend WithEvents pnlLicence As System.Windows.Forms.Panel
+    Friend WithEvents cmbFont As System.Windows.Forms.ComboBox
+    Friend WithEvents rtf As System.Windows.Forms.RichTextBox
+    Friend WithEvents btnSave As System.Windows.Forms.Button
+    Friend WithEvents chkItalic As System.Windows.Forms.CheckBox
+    Friend WithEvents btnOpen As System.Windows.Forms.Button
+    Friend WithEvents chkUnderline As System.Windows.Forms.CheckBox
+    Friend WithEvents chkBold As System.Windows.Forms.CheckBox
+    Friend WithEvents cmbSize As System.Windows.Forms.ComboBox
+    Friend WithEvents chkLicence As System.Windows.Forms.CheckBox
+    Friend WithEvents pnl3 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtLog As System.Windows.Forms.TextBox
+    Friend WithEvents chkCompDone As System.Windows.Forms.CheckBox
+    Friend WithEvents prog As System.Windows.Forms.ProgressBar
+    Friend WithEvents btnOutput As System.Windows.Forms.Button
+    Friend WithEvents txtOutput As System.Windows.Forms.TextBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents picUninstall As System.Windows.Forms.PictureBox
+    Friend WithEvents btnUninstall As System.Windows.Forms.Button
+    Friend WithEvents txtUninstall As System.Windows.Forms.TextBox
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents picIcon As System.Windows.Forms.PictureBox
+    Friend WithEvents btnSetIcon As System.Windows.Forms.Button
+    Friend WithEvents txtIcon As System.Windows.Forms.TextBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents btnCompile As System.Windows.Forms.Button
+    Friend WithEvents pnl0 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents dgvAssoc As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewImageColumn1 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column6 As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents btnRemoveAssoc As System.Windows.Forms.Button
+    Friend WithEvents btnAddAssoc As System.Windows.Forms.Button
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents cmbPlatform As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnRemoveFolder As System.Windows.Forms.Button
+    Friend WithEvents trvFolders As System.Windows.Forms.TreeView
+    Friend WithEvents iml As System.Windows.Forms.ImageList
+    Friend WithEvents btnAddFolder As System.Windows.Forms.Button
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtStart As System.Windows.Forms.TextBox
+    Friend WithEvents txtAD As System.Windows.Forms.TextBox
+    Friend WithEvents txtPF As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents txtCompany As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents txtVersion4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtVersion3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtVersion2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtVersion1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtName As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkUninstall As System.Windows.Forms.CheckBox
+    Friend WithEvents dgvFiles As System.Windows.Forms.DataGridView
+    Friend WithEvents Column4 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column5 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents btnRemoveFile As System.Windows.Forms.Button
+    Friend WithEvents btnAddFile As System.Windows.Forms.Button
+    Friend WithEvents ofd As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents sfd As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents vscrll As System.Windows.Forms.VScrollBar
 End Class
