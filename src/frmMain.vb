@@ -375,7 +375,7 @@ Public Class frmMain
                 Embed(a, a.@Icon)
             Next
             Log("Reading Setup.exe")
-            Dim setup = IO.File.ReadAllBytes(Path.Combine(Path.GetDirectoryName(GetType(frmMain).Assembly.Location), "Setup.exe"))
+            Dim setup = IO.File.ReadAllBytes(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Setup.exe"))
             Log("Encoding the payload")
             Dim payload = System.Text.Encoding.UTF8.GetBytes(x.ToString(SaveOptions.DisableFormatting))
             Using stream = IO.File.Create(output)
@@ -388,7 +388,7 @@ Public Class frmMain
                 stream.Write(System.Text.Encoding.ASCII.GetBytes(PayloadMark), 0, PayloadMark.Length)
             End Using
             Log("Done")
-            If chkCompDone.Checked Then Process.Start(Path.GetDirectoryName(Path.GetFullPath(output)))
+            If chkCompDone.Checked Then Process.Start("explorer.exe", """" & Path.GetDirectoryName(Path.GetFullPath(output)) & """")
             Return True
         Catch ex As Exception
             Log("Build failed: " & ex.Message)
