@@ -330,7 +330,7 @@ Public Class frmMain
     End Sub
 
     Private Sub tsmAbout_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmAbout.Click
-        MessageBox.Show(Me, Application.ProductName & " " & Application.ProductVersion, "About " & Application.ProductName)
+        MessageBox.Show(Me, Application.ProductName & " " & My.Application.Info.Version.ToString(), "About " & Application.ProductName)
     End Sub
 #End Region
 
