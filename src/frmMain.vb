@@ -109,11 +109,10 @@ Public Class frmMain
         AddAssociation("", "", "")
     End Sub
 
-    Private Function AddAssociation(ByVal type As String, ByVal extension As String, ByVal icon As String) As DataGridViewRow
+    Private Sub AddAssociation(ByVal type As String, ByVal extension As String, ByVal icon As String)
         Dim row = dgvAssoc.Rows(dgvAssoc.Rows.Add(iml.Images(1), type, extension, "Browse..."))
         If icon <> "" Then SetAssociationIcon(row, icon)
-        Return row
-    End Function
+    End Sub
 
     Private Sub btnRemoveAssoc_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnRemoveAssoc.Click
         For Each row As DataGridViewRow In dgvAssoc.SelectedRows
