@@ -17,13 +17,17 @@ Module Installer
         Return From name In If(file.@Shortcuts, "").Split(","c) Where name.Trim() <> "" Select name.Trim()
     End Function
 
+    Private Function ShortcutTask(ByVal name As String) As String
+        Return "Start Menu shortcut: " & name
+    End Function
+
     Private Function AssociationTask(ByVal association As XElement) As String
         Return "Associate " & association.@Extension & " files (" & association.@Type & ")"
     End Function
 
     ''' <summary>The additional tasks: a Start Menu shortcut each, a file association each.</summary>
     Friend Function Tasks(ByVal project As XElement) As List(Of String)
-        Dim list = (From file In project.<Files>.<File> From name In Shortcuts(file) Select "Start Menu shortcut: " & name).ToList()
+        Dim list = (From file In project.<Files>.<File> From name In Shortcuts(file) Select ShortcutTask(name)).ToList()
         list.AddRange(From association In project.<Associations>.<Association> Select AssociationTask(association))
         Return list
     End Function
@@ -73,7 +77,7 @@ Module Installer
             WriteFile(target, file.@Data, log)
             If CBool(file.@MainExe) Then mainExe = target
             For Each shortcut In Shortcuts(file)
-                If ticked.Contains("Start Menu shortcut: " & shortcut) Then
+                If ticked.Contains(ShortcutTask(shortcut)) Then
                     CreateFolder(startFolder, log)
                     WriteShortcut(Path.Combine(startFolder, shortcut & ".url"), target, log)
                 End If

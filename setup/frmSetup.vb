@@ -54,10 +54,7 @@ Public Class frmSetup
         btnNext.Enabled = current IsNot pnlInstall AndAlso (current IsNot pnlLicence OrElse radAccept.Checked)
         btnNext.Text = If(current Is pnlComplete, "Finish", "Next >")
         btnCancel.Enabled = current IsNot pnlComplete
-        If current Is pnlInstall Then
-            Show()
-            RunInstall()
-        End If
+        If current Is pnlInstall Then RunInstall()
     End Sub
 
     Private Sub RunInstall()
