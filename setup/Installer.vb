@@ -25,10 +25,10 @@ Module Installer
         Return "Associate " & association.@Extension & " files (" & association.@Type & ")"
     End Function
 
-    ''' <summary>The additional tasks: a Start Menu shortcut each, a file association each.</summary>
+    ''' <summary>The additional tasks: a Start Menu shortcut each, a file association each that names its extension and type.</summary>
     Friend Function Tasks(ByVal project As XElement) As List(Of String)
         Dim list = (From file In project.<Files>.<File> From name In Shortcuts(file) Select ShortcutTask(name)).ToList()
-        list.AddRange(From association In project.<Associations>.<Association> Select AssociationTask(association))
+        list.AddRange(From association In project.<Associations>.<Association> Where association.@Extension <> "" AndAlso association.@Type <> "" Select AssociationTask(association))
         Return list
     End Function
 
@@ -74,6 +74,7 @@ Module Installer
         For Each file In project.<Files>.<File>
             Dim target = Path.Combine(appFolder, LocalPath(file.@Folder), Path.GetFileName(LocalPath(file.@Path)))
             progress("Copying " & target)
+            CreateFolder(Path.GetDirectoryName(target), log)
             WriteFile(target, file.@Data, log)
             If CBool(file.@MainExe) Then mainExe = target
             For Each shortcut In Shortcuts(file)

@@ -14,7 +14,10 @@ Public Class frmSetup
         picSide.Image = EmbeddedImage("SideImage")
         picApp.Image = EmbeddedImage("AppImage")
         pages.AddRange({pnlWelcome, pnlLicence, pnlFolder, pnlTasks, pnlStart, pnlInstall, pnlComplete})
-        If Not CBool(project.@ShowLicence) Then pages.Remove(pnlLicence)
+        If Not CBool(project.@ShowLicence) Then
+            pages.Remove(pnlLicence)
+            pnlLicence.Visible = False
+        End If
         For Each pnl In pages
             For Each label As Control In pnl.Controls
                 If label.Tag IsNot Nothing Then label.Text = Expand(project, project.Element(CStr(label.Tag)).Value)

@@ -1,7 +1,7 @@
 Public Class BuildAndSetupTests
     Private ReadOnly temp As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
 
-    ''' <summary>A project with two files in a sub-folder, shortcuts, a file type, a licence and the uninstall shortcut.</summary>
+    ''' <summary>A project with a file in a sub-folder and one in a folder outside the tree, shortcuts, a file type and a blank one, a licence and the uninstall shortcut.</summary>
     Private Function DesignProject(ByVal f As DratInstaller.frmMain) As String
         Directory.CreateDirectory(temp)
         Dim app = Path.Combine(temp, "drat.exe")
@@ -16,7 +16,9 @@ Public Class BuildAndSetupTests
         f.AddFiles({app, Path.Combine(temp, "readme.txt")})
         f.dgvFiles.Rows(0).Cells(3).Value = "Drat, Drat Two"
         f.dgvFiles.Rows(0).Cells(4).Value = True
+        f.dgvFiles.Rows(1).Cells(2).Value = "docs"
         f.chkUninstall.Checked = True
+        f.btnAddAssoc.PerformClick()
         f.btnAddAssoc.PerformClick()
         f.dgvAssoc.Rows(0).Cells(1).Value = "DratTest.Document"
         f.dgvAssoc.Rows(0).Cells(2).Value = ".drattest"
@@ -63,7 +65,7 @@ Public Class BuildAndSetupTests
 
         Dim installed = Path.Combine(appFolder, "bin", "drat.exe")
         Assert.Equal("program", File.ReadAllText(installed))
-        Assert.Equal("read me", File.ReadAllText(Path.Combine(appFolder, "bin", "readme.txt")))
+        Assert.Equal("read me", File.ReadAllText(Path.Combine(appFolder, "docs", "readme.txt")))
         Assert.Contains("URL=" & New Uri(installed).AbsoluteUri, File.ReadAllText(Path.Combine(startMenu, "Drat.url")))
         Assert.False(File.Exists(Path.Combine(startMenu, "Drat Two.url")))
         Assert.True(File.Exists(Path.Combine(startMenu, "Uninstall DratTest.url")))
@@ -80,6 +82,20 @@ Public Class BuildAndSetupTests
         Assert.Null(Registry.CurrentUser.OpenSubKey("Software\Classes\DratTest.Document"))
         Assert.Null(Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Uninstall\DratTest"))
         Directory.Delete(temp, True)
+    End Sub
+
+    <Fact>
+    Public Sub WizardWithoutLicenceGoesFromWelcomeToTheFolderPage()
+        Dim project As XElement
+        Using f = StartMainWindow()
+            project = f.ProjectXml()
+        End Using
+        Using wizard As New Global.Setup.frmSetup(project, {})
+            wizard.Show()
+            wizard.btnNext.PerformClick()
+            Assert.True(wizard.pnlFolder.Visible)
+            Assert.False(wizard.pnlLicence.Visible)
+        End Using
     End Sub
 
     <Fact>
