@@ -91,7 +91,7 @@ Public Class frmMain
     End Sub
 
     Private Sub AddFile(ByVal file As String, ByVal folder As String, ByVal shortcuts As String, ByVal mainExe As Boolean)
-        Dim row = dgvFiles.Rows(dgvFiles.Rows.Add(Icon.ExtractAssociatedIcon(file).ToBitmap(), Path.GetFileName(file), folder, shortcuts, mainExe))
+        Dim row = dgvFiles.Rows(dgvFiles.Rows.Add(If(IO.File.Exists(file), Icon.ExtractAssociatedIcon(file).ToBitmap(), Nothing), Path.GetFileName(file), folder, shortcuts, mainExe))
         row.Tag = file
     End Sub
 
@@ -126,9 +126,9 @@ Public Class frmMain
         If file <> "" Then SetAssociationIcon(dgvAssoc.Rows(e.RowIndex), file)
     End Sub
 
-    ''' <summary>Shows the .ico file in the row's image cell and keeps its path.</summary>
+    ''' <summary>Shows the .ico file in the row's image cell, while it exists, and keeps its path.</summary>
     Friend Sub SetAssociationIcon(ByVal row As DataGridViewRow, ByVal file As String)
-        row.Cells(0).Value = New Icon(file).ToBitmap()
+        If IO.File.Exists(file) Then row.Cells(0).Value = New Icon(file).ToBitmap()
         row.Tag = file
     End Sub
 #End Region
@@ -238,8 +238,10 @@ Public Class frmMain
             {"SetupIcon", txtIcon}, {"UninstallIcon", txtUninstall}, {"Output", txtOutput}}
     End Function
 
-    ''' <summary>The project as XML: every setting of the four sections. File, Save and Build write this.</summary>
+    ''' <summary>The project as XML: every setting of the four sections, a grid cell still being edited included. File, Save and Build write this.</summary>
     Friend Function ProjectXml() As XElement
+        dgvFiles.EndEdit()
+        dgvAssoc.EndEdit()
         Dim x = <DratInstaller Version=<%= String.Join(".", txtVersion1.Text, txtVersion2.Text, txtVersion3.Text, txtVersion4.Text) %>
                     IncludeUninstall=<%= chkUninstall.Checked %> ShowLicence=<%= chkLicence.Checked %> OpenFolder=<%= chkCompDone.Checked %>>
                     <Folders><%= FolderXml(trvFolders.Nodes) %></Folders>

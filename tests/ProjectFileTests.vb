@@ -16,15 +16,22 @@ Public Class ProjectFileTests
             f.trvFolders.SelectedNode = f.AddFolder("bin")
             f.AddFolder("data")
             f.AddFiles({file})
-            f.dgvFiles.Rows(0).Cells(3).Value = "Drat, Drat Too"
+            f.dgvFiles.CurrentCell = f.dgvFiles.Rows(0).Cells(3)
+            f.dgvFiles.BeginEdit(False)
+            f.dgvFiles.EditingControl.Text = "Drat, Drat Too"
             f.dgvFiles.Rows(0).Cells(4).Value = True
             f.btnAddAssoc.PerformClick()
             f.dgvAssoc.Rows(0).Cells(1).Value = "Drat file"
             f.dgvAssoc.Rows(0).Cells(2).Value = ".drat"
+            Using s = IO.File.Create(file)
+                f.Icon.Save(s)
+            End Using
+            f.SetAssociationIcon(f.dgvAssoc.Rows(0), file)
             f.txtOutput.Text = "/tmp/out.exe"
             f.SaveProject(project)
             saved = WithoutLicence(f.ProjectXml())
         End Using
+        IO.File.Delete(file)
         Using f = StartMainWindow()
             f.Show()
             f.OpenProject(project)
@@ -48,7 +55,6 @@ Public Class ProjectFileTests
             Assert.Equal(0, f.trvFolders.Nodes.Count + f.dgvFiles.Rows.Count + f.dgvAssoc.Rows.Count)
             Assert.False(f.pnlLicence.Enabled)
         End Using
-        IO.File.Delete(file)
         IO.File.Delete(project)
     End Sub
 
