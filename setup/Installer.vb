@@ -132,8 +132,7 @@ Module Installer
 
     ''' <summary>Removes, last first, every file, folder and registry key that the log lists.</summary>
     Friend Sub Uninstall(ByVal logFile As String)
-        Dim entries = IO.File.ReadAllLines(logFile).Reverse()
-        For Each entry In entries
+        For Each entry In IO.File.ReadAllLines(logFile).Reverse()
             Dim item = entry.Split(ControlChars.Tab)
             Select Case item(0)
                 Case "File"

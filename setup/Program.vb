@@ -26,7 +26,7 @@ Module Program
     Friend Function ReadPayload(ByVal file As String, ByRef setup As Byte()) As XElement
         Dim bytes = IO.File.ReadAllBytes(file)
         Dim n = bytes.Length
-        If n < 16 OrElse System.Text.Encoding.ASCII.GetString(bytes, n - 8, 8) <> PayloadMark Then Return Nothing
+        If n < 16 OrElse System.Text.Encoding.ASCII.GetString(bytes, n - PayloadMark.Length, PayloadMark.Length) <> PayloadMark Then Return Nothing
         Dim length = CInt(BitConverter.ToInt64(bytes, n - 16))
         setup = New Byte(n - 16 - length - 1) {}
         Array.Copy(bytes, setup, setup.Length)
